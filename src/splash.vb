@@ -23,8 +23,7 @@ Public Class splash
         ms.Add("Adding some text to the randomtext list...")
         ms.Add("Telling my wife that she must cook because im hungry...")
         ms.Add("Going to the Camping for a nice vacance....")
-        ' Rnd is below 1, so with 15 messages the index runs from 0 to 13.
-        randomText.Text = ms(Int(Rnd() * (ms.Count - 1)))
+        randomText.Text = ms(Int(Rnd() * ms.Count))
         count = count + 1
 
         ' Ticks are 500 ms apart: tick 8 (about 4 s) fills the bar, and tick 9 opens main.

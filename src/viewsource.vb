@@ -1,6 +1,6 @@
 Public Class viewsource
     Private Sub viewsource_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Url is Nothing before any page has loaded, so this line then throws.
+        If main.WebBrowser1.Url Is Nothing Then Exit Sub
         Label2.Text = main.WebBrowser1.Url.AbsoluteUri
         TextBox1.Text = main.WebBrowser1.DocumentText
     End Sub

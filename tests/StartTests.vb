@@ -21,4 +21,17 @@ Public Class StartTests
         Assert.Equal(100, s.ProgressBar1.Value)
         Assert.True(Application.OpenForms.OfType(Of main)().Any(Function(m) m.Visible))
     End Sub
+
+    <Fact>
+    Public Sub SplashTicksCanShowEveryMessage()
+        Dim s As New splash()
+        Dim tick = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim seen As New HashSet(Of String)
+        For i = 1 To 2000
+            tick.Invoke(s.setRandomText, {EventArgs.Empty})
+            seen.Add(s.randomText.Text)
+        Next
+        seen.Remove("Loading program...")
+        Assert.Equal(15, seen.Count)
+    End Sub
 End Class
