@@ -25,9 +25,9 @@ Public Class updater
 
         Dim readUpdate As New System.IO.StreamReader(Location)
         Dim latestversion As String = readUpdate.ReadToEnd.Replace(".", "")
-        ' Both values are strings, so this compares text: "20" against "21" (from "2.1") finds an
-        ' update.
-        If currentversion < latestversion Then
+        readUpdate.Close()
+        ' Val compares the numbers, not the text: "20" against "100" (from "10.0") finds an update.
+        If Val(currentversion) < Val(latestversion) Then
             Me.Text = "New update available!"
             Button2.Text = "New update available!"
             download.Enabled = True

@@ -37,20 +37,24 @@ Public Class UpdaterTests
         Return u
     End Function
 
-    <Fact>
-    Public Sub NewerVersionEnablesDownload()
+    <Theory>
+    <InlineData("2.1")>
+    <InlineData("10.0")>
+    Public Sub NewerVersionEnablesDownload(version As String)
         Dim whoops As Boolean
-        Dim u = Check("2.1", whoops)
+        Dim u = Check(version, whoops)
         Assert.False(whoops)
         Assert.Equal("New update available!", u.Button2.Text)
         Assert.True(u.download.Enabled)
         u.Close()
     End Sub
 
-    <Fact>
-    Public Sub SameVersionFindsNoUpdate()
+    <Theory>
+    <InlineData("2.0")>
+    <InlineData("2.0" & vbLf)>
+    Public Sub SameVersionFindsNoUpdate(version As String)
         Dim whoops As Boolean
-        Dim u = Check("2.0", whoops)
+        Dim u = Check(version, whoops)
         Assert.False(whoops)
         Assert.Equal("No update available", u.Button2.Text)
         Assert.False(u.download.Enabled)
