@@ -30,16 +30,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set
-                resourceCulture = Value
-            End Set
-        End Property
-
         Friend ReadOnly Property Android_Browser_256() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Android_Browser_256", resourceCulture)
