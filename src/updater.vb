@@ -26,6 +26,7 @@ Public Class updater
         Dim readUpdate As New System.IO.StreamReader(Location)
         Dim latestversion As String = readUpdate.ReadToEnd.Replace(".", "")
         readUpdate.Close()
+        File.Delete(Location)
         ' Val compares the numbers, not the text: "20" against "100" (from "10.0") finds an update.
         If Val(currentversion) < Val(latestversion) Then
             Me.Text = "New update available!"
