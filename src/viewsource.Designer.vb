@@ -25,7 +25,7 @@ Partial Class viewsource
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Label2 = New System.Windows.Forms.TextBox()
+        Me.urlBox = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
         'TextBox1
@@ -56,13 +56,13 @@ Partial Class viewsource
         Me.Button1.Text = "Close source viewer"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'Label2
+        'urlBox
         '
-        Me.Label2.Location = New System.Drawing.Point(48, 10)
-        Me.Label2.Name = "Label2"
-        Me.Label2.ReadOnly = True
-        Me.Label2.Size = New System.Drawing.Size(271, 20)
-        Me.Label2.TabIndex = 4
+        Me.urlBox.Location = New System.Drawing.Point(48, 10)
+        Me.urlBox.Name = "urlBox"
+        Me.urlBox.ReadOnly = True
+        Me.urlBox.Size = New System.Drawing.Size(271, 20)
+        Me.urlBox.TabIndex = 4
         '
         'viewsource
         '
@@ -70,7 +70,7 @@ Partial Class viewsource
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(813, 515)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.urlBox)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBox1)
@@ -85,5 +85,5 @@ Partial Class viewsource
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Label2 As System.Windows.Forms.TextBox
+    Friend WithEvents urlBox As System.Windows.Forms.TextBox
 End Class

@@ -1,7 +1,7 @@
 Public Class viewsource
     Private Sub viewsource_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If main.WebBrowser1.Url Is Nothing Then Exit Sub
-        Label2.Text = main.WebBrowser1.Url.AbsoluteUri
+        urlBox.Text = main.WebBrowser1.Url.AbsoluteUri
         TextBox1.Text = main.WebBrowser1.DocumentText
     End Sub
 

@@ -7,7 +7,7 @@ Public Class SourceViewerTests
             browser.sourceButton.PerformClick()
             Dim viewer = Application.OpenForms.OfType(Of viewsource)().Single()
             Assert.True(viewer.Visible)
-            Assert.Equal("", viewer.Label2.Text)
+            Assert.Equal("", viewer.urlBox.Text)
             Assert.Equal("<!-- No sourcecode reported -->", viewer.TextBox1.Text)
             viewer.Button1.PerformClick()
             Assert.True(viewer.IsDisposed)
