@@ -1,5 +1,5 @@
 Public Class splash
-    Dim count As String
+    Dim count As Integer
 
     Private Sub splash_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         setRandomText.Start()

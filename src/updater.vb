@@ -11,7 +11,7 @@ Public Class updater
         Dim Location As String
 
         ' A random suffix keeps this download apart from earlier files in the temp folder.
-        Dim RandomNumber As Integer = RandomClass.Next("10000", "9999999")
+        Dim RandomNumber As Integer = RandomClass.Next(10000, 9999999)
         Location = System.IO.Path.GetTempPath & "\latestversion" & RandomNumber.ToString
         Try
             ' On failure the check button is reset and download stays disabled.
